@@ -481,7 +481,7 @@ Partial Public Class frmKbTest
     End Sub
 
     Private Sub chkWriteLog_CheckedChanged(sender As Object, e As EventArgs) Handles chkWriteLog.CheckedChanged
-
+        WriteToLogFileToolStripMenuItem.Checked = chkWriteLog.Checked
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
