@@ -11,6 +11,7 @@ Partial Public Class frmKbTest
         FrmLogo.ShowDialog()
 
         SetTitle()
+        IsRegistered = RegisterCheck()
         ' This instance is used only to compare types and is disposed after the loop. Only direct
         ' children of panKeyboard are loaded.
         Dim uc As New UCKey
