@@ -37,7 +37,7 @@ Public Class LicenceTests
     Sub TheAboutBoxShowsTheRefusalOfAnEmptyNameAndKey()
         Using about As New FrmAbout
             about.Show()
-            Assert.Equal("KeyboardTester 1.0.0", about.lblProduct.Text.Split("+"c)(0))
+            Assert.Equal("KeyboardTester 1.0.0", about.lblProduct.Text)
             about.btnRegister.PerformClick()
             Assert.Contains("not valid", about.lblRegister.Text)
             Assert.True(about.txtKey.Visible)
