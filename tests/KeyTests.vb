@@ -47,7 +47,7 @@ Public Class KeyTests
         Try
             Send(form, msg, vk, lParam)
             Assert.Equal(status, KeyOf(form, tag).Status)
-            Assert.Equal(1, form.panKeyboard.Controls.OfType(Of UCKey)().Count(Function(k) k.Status = status))
+            Assert.Equal(1, NumberedKeys(form).Count(Function(k) k.Status = status))
         Finally
             form.Close()
         End Try
@@ -61,7 +61,7 @@ Public Class KeyTests
             Send(form, frmKbTest.WM_KEYDOWN, &H7, &H10001)
             Send(form, frmKbTest.WM_KEYUP, &H7, Released Or &H10000)
             Assert.Equal("", form.txtEvent.Text)
-            Assert.All(form.panKeyboard.Controls.OfType(Of UCKey)().Where(Function(k) IsNumeric(k.Tag)), Sub(k) Assert.Equal(emStatus.Null, k.Status))
+            Assert.All(NumberedKeys(form), Sub(k) Assert.Equal(emStatus.Null, k.Status))
         Finally
             form.Close()
         End Try
@@ -105,7 +105,7 @@ Public Class KeyTests
             Send(form, frmKbTest.WM_KEYDOWN, &H41, &H401E0001)
             Send(form, frmKbTest.WM_KEYDOWN, &H2D, &H520001)
             form.ClearToolStripMenuItem.PerformClick()
-            Assert.All(form.panKeyboard.Controls.OfType(Of UCKey)().Where(Function(k) IsNumeric(k.Tag)), Sub(k) Assert.Equal(emStatus.Null, k.Status))
+            Assert.All(NumberedKeys(form), Sub(k) Assert.Equal(emStatus.Null, k.Status))
             For Each box As Control In New Control() {form.lblDelayTime, form.lblTypematicRate, form.lblVKeyCode, form.lblKeyScanCode, form.txtEvent}
                 Assert.Equal("", box.Text)
             Next

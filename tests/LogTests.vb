@@ -45,7 +45,7 @@ Public Class LogTests
             Assert.Equal(emStatus.LightOff, form.UcKeyNumLockLed.Status)
             Assert.Equal(emStatus.LightOff, form.UcKeyScrollLockLed.Status)
             Assert.Equal(emStatus.Up, KeyOf(form, "31").Status)
-            Assert.Equal(1, form.panKeyboard.Controls.OfType(Of UCKey)().Count(Function(k) IsNumeric(k.Tag) And k.Status <> emStatus.Null))
+            Assert.Equal(1, NumberedKeys(form).Count(Function(k) k.Status <> emStatus.Null))
         Finally
             Process.Start("xdotool", "key Caps_Lock").WaitForExit()
             form.Close()

@@ -3,7 +3,7 @@ Public Class StartTests
     Sub EveryKeyHoldsItsCodeAndCaptionAndTheTitleNamesTheVersion()
         Dim form As frmKbTest = StartForm()
         Try
-            Dim keys = form.panKeyboard.Controls.OfType(Of UCKey)().Where(Function(k) IsNumeric(k.Tag)).ToList()
+            Dim keys = NumberedKeys(form).ToList()
             Assert.Equal(149, keys.Count)
             For Each key As UCKey In keys
                 Dim i As Integer = Array.IndexOf(Common.ConfigG.KeyNo, CInt(key.Tag))

@@ -25,8 +25,13 @@ Module TestForm
         GetType(frmKbTest).GetMethod("ProcessKeyPreview", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, New Object() {m})
     End Sub
 
+    ''' <summary>The on-screen keys with a numeric Tag: all but the three lamps.</summary>
+    Function NumberedKeys(ByVal form As frmKbTest) As IEnumerable(Of UCKey)
+        Return form.panKeyboard.Controls.OfType(Of UCKey)().Where(Function(k) IsNumeric(k.Tag))
+    End Function
+
     Function KeyOf(ByVal form As frmKbTest, ByVal tag As String) As UCKey
-        Return form.panKeyboard.Controls.OfType(Of UCKey)().Single(Function(k) CStr(k.Tag) = tag)
+        Return NumberedKeys(form).Single(Function(k) CStr(k.Tag) = tag)
     End Function
 
     Function LogPath(ByVal form As frmKbTest) As String
