@@ -23,7 +23,7 @@ Partial Public Class frmKbTest
         SetKeyboardIndicator()
 
         If Not Directory.Exists(Application.StartupPath & "\output") Then Directory.CreateDirectory(Application.StartupPath & "\output")
-        LogName = Format(Date.Now, "yyyy-MM-dd-hhmmss") & ".log"
+        LogName = Format(Date.Now, "yyyy-MM-dd-HHmmss") & ".log"
         ' The file is opened for the whole session. Whether anything is written is decided per
         ' line in WriteLog.
         LogStream = File.Open(Application.StartupPath & "\output\" & LogName, FileMode.OpenOrCreate)
@@ -110,7 +110,7 @@ Partial Public Class frmKbTest
 
                     ' VK 33-40 and 45-46 are shared by the navigation cluster and the numpad. The
                     ' extended flag picks the dedicated key, and its absence picks the numpad key.
-                    Case 33 To 46
+                    Case 33 To 40, 45, 46
                         Select Case m.WParam.ToInt64
                             Case 45 'Insert
                                 If m.LParam.ToInt64 And &H1000000 Then
@@ -204,7 +204,7 @@ Partial Public Class frmKbTest
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.RMenu, Keys.LMenu), UCKey.emStatus.Up)
                         End Select
 
-                    Case 33 To 46
+                    Case 33 To 40, 45, 46
                         Select Case m.WParam.ToInt64
                             Case 45 'Insert
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.Insert, Keys.NumPad0), UCKey.emStatus.Up)

@@ -42,6 +42,8 @@ Public Class KeyTests
     <InlineData(frmKbTest.WM_KEYDOWN, &H10, &H360001, "57", emStatus.Down)>
     <InlineData(frmKbTest.WM_KEYDOWN, &H10, &H2A0001, "44", emStatus.Down)>
     <InlineData(frmKbTest.WM_KEYUP, &H10, &HC0360001L, "57", emStatus.Up)>
+    <InlineData(frmKbTest.WM_KEYDOWN, &H2C, &H1370001, "124", emStatus.Down)>
+    <InlineData(frmKbTest.WM_KEYUP, &H2C, &HC1370001L, "124", emStatus.Up)>
     Sub SharedCodesLightTheKeyThatTheFlagsName(ByVal msg As Integer, ByVal vk As Integer, ByVal lParam As Long, ByVal tag As String, ByVal status As emStatus)
         Dim form As frmKbTest = StartForm()
         Try
