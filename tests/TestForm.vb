@@ -7,7 +7,6 @@ Imports System.Reflection
 ''' Starts frmKbTest as Common.main does and feeds it Windows key messages.
 ''' </summary>
 Module TestForm
-    Public Const Extended As Long = &H1000000
     Public Const Released As Long = &HC0000001L
 
     ''' <summary>The shipped config loaded, the form shown; FrmLogo closes by itself.</summary>
