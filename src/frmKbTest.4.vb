@@ -294,7 +294,7 @@ Partial Public Class frmKbTest
         ' log line and no typematic update.
         If ShowEvent Then
             DisplayEvent(keyValue, Status)
-            MeasureTyepmatic(keyValue, Status)
+            MeasureTypematic(keyValue, Status)
         End If
 
     End Sub
@@ -371,7 +371,7 @@ Partial Public Class frmKbTest
         End If
     End Sub
 
-    Sub MeasureTyepmatic(vKey As Keys, status As UCKey.emStatus)
+    Sub MeasureTypematic(vKey As Keys, status As UCKey.emStatus)
         If status = UCKey.emStatus.Down Or status = UCKey.emStatus.ExtDown Then
             If LastKey = vKey Then
                 If IsInDelay Then
