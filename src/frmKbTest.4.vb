@@ -12,13 +12,10 @@ Partial Public Class frmKbTest
 
         SetTitle()
         IsRegistered = RegisterCheck()
-        ' This instance is used only to compare types and is disposed after the loop. Only direct
-        ' children of panKeyboard are loaded.
-        Dim uc As New UCKey
+        ' Only direct children of panKeyboard are loaded.
         For Each ctrl As Control In panKeyboard.Controls
-            If ctrl.GetType Is uc.GetType Then DirectCast(ctrl, UCKey).LoadData()
+            If ctrl.GetType Is GetType(UCKey) Then DirectCast(ctrl, UCKey).LoadData()
         Next
-        uc.Dispose()
 
         SetKeyboardIndicator()
 
@@ -280,16 +277,14 @@ Partial Public Class frmKbTest
     End Sub
 
     Sub SetKeyDisplay(ByVal keyValue As Keys, ByVal Status As UCKey.emStatus, Optional ByVal ShowEvent As Boolean = 1)
-        Dim uc As New UCKey
         For Each ctrl As Control In panKeyboard.Controls
-            If ctrl.GetType Is uc.GetType Then
+            If ctrl.GetType Is GetType(UCKey) Then
                 ' Every key control with a matching VKCode is updated, not just the first one.
                 If DirectCast(ctrl, UCKey).VKCode = keyValue Then
                     DirectCast(ctrl, UCKey).Status = Status
                 End If
             End If
         Next
-        uc.Dispose()
         ' With ShowEvent false, only the on-screen state changes. There is no event list entry, no
         ' log line and no typematic update.
         If ShowEvent Then
@@ -303,15 +298,13 @@ Partial Public Class frmKbTest
     ''' matches.
     ''' </summary>
     Function GetKeyDisplay(ByVal keyValue As Keys) As UCKey.emStatus
-        Dim uc As New UCKey
         For Each ctrl As Control In panKeyboard.Controls
-            If ctrl.GetType Is uc.GetType Then
+            If ctrl.GetType Is GetType(UCKey) Then
                 If DirectCast(ctrl, UCKey).VKCode = keyValue Then
                     GetKeyDisplay = DirectCast(ctrl, UCKey).Status
                 End If
             End If
         Next
-        uc.Dispose()
 
     End Function
 
@@ -447,13 +440,11 @@ Partial Public Class frmKbTest
     End Sub
 
     Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnClear.Click
-        Dim uc As New UCKey
         For Each ctrl As Control In panKeyboard.Controls
-            If ctrl.GetType Is uc.GetType Then
+            If ctrl.GetType Is GetType(UCKey) Then
                 DirectCast(ctrl, UCKey).Status = UCKey.emStatus.Null
             End If
         Next
-        uc.Dispose()
         SetKeyboardIndicator()
 
         ' Only the displayed measurements are reset here. LastKey and the delay flags are left as
