@@ -59,9 +59,9 @@ Partial Public Class frmKbTest
                 lblKeyScanCode.Text = "0x" & Hex((m.LParam.ToInt64 And &H1FF0000) >> 16).PadLeft(3, "0")
 
                 Select Case m.WParam.ToInt64
-                    Case 12 To 18 '0~6
+                    Case Keys.Clear To Keys.Menu
                         Select Case m.WParam.ToInt64
-                            Case 12 '5
+                            Case Keys.Clear
                                 ' Bit 24 of lParam is the extended-key flag. With NumLock off,
                                 ' numpad keys arrive with navigation VK codes and no flag, while
                                 ' the dedicated keys set it. That is the only way to tell the two
@@ -71,7 +71,7 @@ Partial Public Class frmKbTest
                                 Else
                                     SetKeyDisplay(Keys.NumPad5, UCKey.emStatus.ExtDown)
                                 End If
-                            Case 13
+                            Case Keys.Return
                                 ' Numpad Enter sends the same VK as the main Enter but with the
                                 ' extended flag. It is mapped to Keys.Separator so that it lights
                                 ' its own on-screen key.
@@ -83,7 +83,7 @@ Partial Public Class frmKbTest
 
                             Case 14, 15 'Undefined
                                 SetKeyDisplay(m.WParam.ToInt64, UCKey.emStatus.Down)
-                            Case 16 'Shift (RShift scan code 0x36)
+                            Case Keys.ShiftKey 'RShift scan code 0x36
                                 ' Both Shift keys send VK 16 without the extended flag, so only
                                 ' the scan-code byte can tell them apart. 0x36 is the right one.
                                 If (m.LParam.ToInt64 And &HFF0000) = &H360000 Then
@@ -91,13 +91,13 @@ Partial Public Class frmKbTest
                                 Else
                                     SetKeyDisplay(Keys.LShiftKey, UCKey.emStatus.Down, 1)
                                 End If
-                            Case 17 'Ctrl
+                            Case Keys.ControlKey
                                 If m.LParam.ToInt64 And &H1000000 Then
                                     SetKeyDisplay(Keys.RControlKey, UCKey.emStatus.Down, 1)
                                 Else
                                     SetKeyDisplay(Keys.LControlKey, UCKey.emStatus.Down, 1)
                                 End If
-                            Case 18 'Alt
+                            Case Keys.Menu 'Alt
                                 If m.LParam.ToInt64 And &H1000000 Then
                                     SetKeyDisplay(Keys.RMenu, UCKey.emStatus.Down, 1)
                                 Else
@@ -107,63 +107,63 @@ Partial Public Class frmKbTest
 
                     ' VK 33-40 and 45-46 are shared by the navigation cluster and the numpad. The
                     ' extended flag picks the dedicated key, and its absence picks the numpad key.
-                    Case 33 To 40, 45, 46
+                    Case Keys.Prior To Keys.Down, Keys.Insert, Keys.Delete
                         Select Case m.WParam.ToInt64
-                            Case 45 'Insert
+                            Case Keys.Insert
                                 If m.LParam.ToInt64 And &H1000000 Then
                                     SetKeyDisplay(Keys.Insert, UCKey.emStatus.Down)
                                 Else
                                     SetKeyDisplay(Keys.NumPad0, UCKey.emStatus.ExtDown)
                                 End If
-                            Case 46 'Delete
+                            Case Keys.Delete
                                 If m.LParam.ToInt64 And &H1000000 Then
                                     SetKeyDisplay(Keys.Delete, UCKey.emStatus.Down)
                                 Else
                                     SetKeyDisplay(Keys.Decimal, UCKey.emStatus.ExtDown)
                                 End If
-                            Case 35 'End
+                            Case Keys.End
                                 If m.LParam.ToInt64 And &H1000000 Then
                                     SetKeyDisplay(Keys.End, UCKey.emStatus.Down)
                                 Else
                                     SetKeyDisplay(Keys.NumPad1, UCKey.emStatus.ExtDown)
                                 End If
-                            Case 40 'Down
+                            Case Keys.Down
                                 If m.LParam.ToInt64 And &H1000000 Then
                                     SetKeyDisplay(Keys.Down, UCKey.emStatus.Down)
                                 Else
                                     SetKeyDisplay(Keys.NumPad2, UCKey.emStatus.ExtDown)
                                 End If
-                            Case 34 'Page Down
+                            Case Keys.Next 'Page Down
                                 If m.LParam.ToInt64 And &H1000000 Then
                                     SetKeyDisplay(Keys.Next, UCKey.emStatus.Down)
                                 Else
                                     SetKeyDisplay(Keys.NumPad3, UCKey.emStatus.ExtDown)
                                 End If
-                            Case 37 'Left
+                            Case Keys.Left
                                 If m.LParam.ToInt64 And &H1000000 Then
                                     SetKeyDisplay(Keys.Left, UCKey.emStatus.Down)
                                 Else
                                     SetKeyDisplay(Keys.NumPad4, UCKey.emStatus.ExtDown)
                                 End If
-                            Case 39 'Right
+                            Case Keys.Right
                                 If m.LParam.ToInt64 And &H1000000 Then
                                     SetKeyDisplay(Keys.Right, UCKey.emStatus.Down)
                                 Else
                                     SetKeyDisplay(Keys.NumPad6, UCKey.emStatus.ExtDown)
                                 End If
-                            Case 36 'Home
+                            Case Keys.Home
                                 If m.LParam.ToInt64 And &H1000000 Then
                                     SetKeyDisplay(Keys.Home, UCKey.emStatus.Down)
                                 Else
                                     SetKeyDisplay(Keys.NumPad7, UCKey.emStatus.ExtDown)
                                 End If
-                            Case 38 'Up
+                            Case Keys.Up
                                 If m.LParam.ToInt64 And &H1000000 Then
                                     SetKeyDisplay(Keys.Up, UCKey.emStatus.Down)
                                 Else
                                     SetKeyDisplay(Keys.NumPad8, UCKey.emStatus.ExtDown)
                                 End If
-                            Case 33 'Page Up
+                            Case Keys.Prior 'Page Up
                                 If m.LParam.ToInt64 And &H1000000 Then
                                     SetKeyDisplay(Keys.Prior, UCKey.emStatus.Down)
                                 Else
@@ -179,13 +179,13 @@ Partial Public Class frmKbTest
                 lblVKeyCode.Text = "0x" & Hex(m.WParam.ToInt64).PadLeft(2, "0")
                 lblKeyScanCode.Text = "0x" & Hex((m.LParam.ToInt64 And &H1FF0000) >> 16).PadLeft(3, "0")
                 Select Case m.WParam.ToInt64
-                    Case 12 To 18 '0~6
+                    Case Keys.Clear To Keys.Menu
                         Select Case m.WParam.ToInt64
-                            Case 12 '5
+                            Case Keys.Clear
                                 ' Key-up must use the same mapping as key-down, or the control lit
                                 ' on press would never be released.
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.Clear, Keys.NumPad5), UCKey.emStatus.Up)
-                            Case 13
+                            Case Keys.Return
                                 If m.LParam.ToInt64 And &H1000000 Then 'NumpadEnter (Ext)
                                     SetKeyDisplay(Keys.Separator, UCKey.emStatus.Up)
                                 Else
@@ -193,35 +193,35 @@ Partial Public Class frmKbTest
                                 End If
                             Case 14, 15 'Undefined
                                 SetKeyDisplay(m.WParam.ToInt64, UCKey.emStatus.Up)
-                            Case 16 'Shift (RShift scan code 0x36)
+                            Case Keys.ShiftKey 'RShift scan code 0x36
                                 SetKeyDisplay(IIf((m.LParam.ToInt64 And &HFF0000) = &H360000, Keys.RShiftKey, Keys.LShiftKey), UCKey.emStatus.Up)
-                            Case 17 'Ctrl
+                            Case Keys.ControlKey
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.RControlKey, Keys.LControlKey), UCKey.emStatus.Up)
-                            Case 18 'Alt
+                            Case Keys.Menu 'Alt
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.RMenu, Keys.LMenu), UCKey.emStatus.Up)
                         End Select
 
-                    Case 33 To 40, 45, 46
+                    Case Keys.Prior To Keys.Down, Keys.Insert, Keys.Delete
                         Select Case m.WParam.ToInt64
-                            Case 45 'Insert
+                            Case Keys.Insert
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.Insert, Keys.NumPad0), UCKey.emStatus.Up)
-                            Case 46 'Delete
+                            Case Keys.Delete
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.Delete, Keys.Decimal), UCKey.emStatus.Up)
-                            Case 35 'End
+                            Case Keys.End
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.End, Keys.NumPad1), UCKey.emStatus.Up)
-                            Case 40 'Down
+                            Case Keys.Down
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.Down, Keys.NumPad2), UCKey.emStatus.Up)
-                            Case 34 'Page Down
+                            Case Keys.Next 'Page Down
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.Next, Keys.NumPad3), UCKey.emStatus.Up)
-                            Case 37 'Left
+                            Case Keys.Left
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.Left, Keys.NumPad4), UCKey.emStatus.Up)
-                            Case 39 'Right
+                            Case Keys.Right
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.Right, Keys.NumPad6), UCKey.emStatus.Up)
-                            Case 36 'Home
+                            Case Keys.Home
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.Home, Keys.NumPad7), UCKey.emStatus.Up)
-                            Case 38 'Up
+                            Case Keys.Up
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.Up, Keys.NumPad8), UCKey.emStatus.Up)
-                            Case 33 'Page Up
+                            Case Keys.Prior 'Page Up
                                 SetKeyDisplay(IIf(m.LParam.ToInt64 And &H1000000, Keys.Prior, Keys.NumPad9), UCKey.emStatus.Up)
                         End Select
 
